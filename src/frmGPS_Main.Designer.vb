@@ -2584,6 +2584,7 @@ Partial Class frmGPS_Main
         Me.lblRdData.ForeColor = System.Drawing.Color.White
         Me.lblRdData.Location = New System.Drawing.Point(0, 0)
         Me.lblRdData.Margin = New System.Windows.Forms.Padding(0)
+        Me.lblRdData.MinimumSize = New System.Drawing.Size(998, 0)
         Me.lblRdData.Name = "lblRdData"
         Me.lblRdData.Size = New System.Drawing.Size(557, 17)
         Me.lblRdData.TabIndex = 4
