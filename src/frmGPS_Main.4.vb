@@ -468,10 +468,11 @@ Partial Public Class frmGPS_Main
             'Test that end of statement at *
             If mssg(CharNum) = "*" Then
                 'Extract received checksum after * and convert from hex to integer
-                mssg = Mid(mssg, CharNum + 2)
+                mssg = Mid(mssg, CharNum + 2, 2)
                 ' Mid is 1-based while CharNum is the 0-based index of "*", so CharNum + 2 starts
-                ' just after the asterisk. For "$AB*03", "*" is at index 3 and Mid(mssg, 5) gives
-                ' "03", which matches "A" (&H41) Xor "B" (&H42) = &H03.
+                ' just after the asterisk. For "$AB*03" & vbCrLf, "*" is at index 3 and
+                ' Mid(mssg, 5, 2) gives "03", without the CR/LF, which matches "A" (&H41) Xor "B"
+                ' (&H42) = &H03.
                 CheckSum = Convert.ToInt32(CDec("&H" & mssg))
                 'Compare calculated to checksum value
                 If (CheckSum = CalcSum) Then

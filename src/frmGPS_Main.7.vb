@@ -98,7 +98,7 @@ Partial Public Class frmGPS_Main
         Dim SValue As String = ""
         NMEASent = NMEA_GSA
         LocMID = ""
-        ' GSA_MID, GSA_SatMrk and GSV_MID need at least three elements, and SatUsed needs room for
+        ' GSA_MID and GSA_SatMrk need at least three elements, and SatUsed needs room for
         ' the GGA satellite count.
         GSA_MID(0) = ""
         GSA_MID(1) = ""
@@ -147,10 +147,10 @@ Partial Public Class frmGPS_Main
             If (GSA_MID(0) = "") Then
                 GSA_MID(0) = LocMID
                 GSA_SatMrk(0) = i
-            ElseIf ((GSV_MID(1) = "") And Not (GSA_MID(0) = LocMID)) Then
+            ElseIf ((GSA_MID(1) = "") And Not (GSA_MID(0) = LocMID)) Then
                 GSA_MID(1) = LocMID
                 GSA_SatMrk(1) = i
-            ElseIf ((GSV_MID(2) = "") And Not (GSA_MID(0) = LocMID) And Not (GSA_MID(1) = LocMID)) Then
+            ElseIf ((GSA_MID(2) = "") And Not (GSA_MID(0) = LocMID) And Not (GSA_MID(1) = LocMID)) Then
                 GSA_MID(2) = LocMID
                 GSA_SatMrk(2) = i
             End If

@@ -335,14 +335,6 @@ Partial Public Class frmGPS_Main
                     lblSNR_24.Top = CInt(132 - (PlotHgt * 2.0))
                     lblSNR_24.Height = CInt(15 + (PlotHgt * 2.0))
                 Case 24
-                    Me.lblSV_24.Text = SV(PlotCount)
-                    Me.lblEl_24.Text = El(PlotCount)
-                    Me.lblAz_24.Text = Az(PlotCount)
-                    Me.lblSNR_24.Text = SNR(PlotCount)
-                    If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_24.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_24.Height = CInt(15 + (PlotHgt * 2.0))
-                Case 25
                     Me.lblSV_25.Text = SV(PlotCount)
                     Me.lblEl_25.Text = El(PlotCount)
                     Me.lblAz_25.Text = Az(PlotCount)
@@ -350,7 +342,7 @@ Partial Public Class frmGPS_Main
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
                     lblSNR_25.Top = CInt(132 - (PlotHgt * 2.0))
                     lblSNR_25.Height = CInt(15 + (PlotHgt * 2.0))
-                Case 26
+                Case 25
                     Me.lblSV_26.Text = SV(PlotCount)
                     Me.lblEl_26.Text = El(PlotCount)
                     Me.lblAz_26.Text = Az(PlotCount)
@@ -358,7 +350,7 @@ Partial Public Class frmGPS_Main
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
                     lblSNR_26.Top = CInt(132 - (PlotHgt * 2.0))
                     lblSNR_26.Height = CInt(15 + (PlotHgt * 2.0))
-                Case 27
+                Case 26
                     Me.lblSV_27.Text = SV(PlotCount)
                     Me.lblEl_27.Text = El(PlotCount)
                     Me.lblAz_27.Text = Az(PlotCount)
@@ -366,7 +358,7 @@ Partial Public Class frmGPS_Main
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
                     lblSNR_27.Top = CInt(132 - (PlotHgt * 2.0))
                     lblSNR_27.Height = CInt(15 + (PlotHgt * 2.0))
-                Case 28
+                Case 27
                     Me.lblSV_28.Text = SV(PlotCount)
                     Me.lblEl_28.Text = El(PlotCount)
                     Me.lblAz_28.Text = Az(PlotCount)
@@ -374,7 +366,7 @@ Partial Public Class frmGPS_Main
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
                     lblSNR_28.Top = CInt(132 - (PlotHgt * 2.0))
                     lblSNR_28.Height = CInt(15 + (PlotHgt * 2.0))
-                Case 29
+                Case 28
                     Me.lblSV_29.Text = SV(PlotCount)
                     Me.lblEl_29.Text = El(PlotCount)
                     Me.lblAz_29.Text = Az(PlotCount)
@@ -382,7 +374,7 @@ Partial Public Class frmGPS_Main
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
                     lblSNR_29.Top = CInt(132 - (PlotHgt * 2.0))
                     lblSNR_29.Height = CInt(15 + (PlotHgt * 2.0))
-                Case 30
+                Case 29
                     Me.lblSV_30.Text = SV(PlotCount)
                     Me.lblEl_30.Text = El(PlotCount)
                     Me.lblAz_30.Text = Az(PlotCount)
@@ -390,7 +382,7 @@ Partial Public Class frmGPS_Main
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
                     lblSNR_30.Top = CInt(132 - (PlotHgt * 2.0))
                     lblSNR_30.Height = CInt(15 + (PlotHgt * 2.0))
-                Case 31
+                Case 30
                     Me.lblSV_31.Text = SV(PlotCount)
                     Me.lblEl_31.Text = El(PlotCount)
                     Me.lblAz_31.Text = Az(PlotCount)
@@ -398,7 +390,7 @@ Partial Public Class frmGPS_Main
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
                     lblSNR_31.Top = CInt(132 - (PlotHgt * 2.0))
                     lblSNR_31.Height = CInt(15 + (PlotHgt * 2.0))
-                Case 32
+                Case 31
                     Me.lblSV_32.Text = SV(PlotCount)
                     Me.lblEl_32.Text = El(PlotCount)
                     Me.lblAz_32.Text = Az(PlotCount)
