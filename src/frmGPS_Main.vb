@@ -4,6 +4,7 @@ Imports System.IO.Ports
 Imports wyDay.Controls
 Imports System.Reflection
 Imports System.Text
+Imports System.Runtime.InteropServices
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmGPS_Main
     Inherits System.Windows.Forms.Form
@@ -62,9 +63,10 @@ Partial Public Class frmGPS_Main
     ''' <summary>
     ''' This binds the ANSI entry point, so file names and paths are converted to the system code
     ''' page, and characters outside it may not survive. By the Win32 contract, a result of 32 or
-    ''' less means the launch failed.
+    ''' less means the launch failed. The strings are only read, so they go as plain LPStr: a
+    ''' Declare's default by-reference string copy-back fails on Nothing under Mono.
     ''' </summary>
-    Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
+    Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, <MarshalAs(UnmanagedType.LPStr)> ByVal lpOperation As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpFile As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpParameters As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
 
     '   Firmware variables (NMEA output messages).
 
