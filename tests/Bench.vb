@@ -40,7 +40,7 @@ Public NotInheritable Class Bench
             moduleProcess = Process.Start(start)
             AddHandler moduleProcess.OutputDataReceived, Sub(s, e) AppendModuleLine(e.Data)
             moduleProcess.BeginOutputReadLine()
-            Assert.True(SpinUntil(Function() ModuleOutput.Contains("GPS module on")), "the stand-in module did not start")
+            Assert.True(Until(Function() ModuleOutput.Contains("GPS module on")), "the stand-in module did not start")
         End If
         AddHandler dialogCloser.Tick, AddressOf CloseDialogs
         dialogCloser.Start()
@@ -86,10 +86,6 @@ Public NotInheritable Class Bench
     Public Sub Pump(ByVal seconds As Double)
         Until(Function() False, seconds)
     End Sub
-
-    Private Shared Function SpinUntil(ByVal condition As Func(Of Boolean)) As Boolean
-        Return SpinWait.SpinUntil(condition, 10000)
-    End Function
 
     ''' <summary>Clicks the COM Port list, as a user does to find and connect the module.</summary>
     Public Sub Connect()
