@@ -74,11 +74,11 @@ Partial Public Class frmGPS_Main
             ElseIf ModuleType = 7 Or ModuleType = 8 Then
                 ' These types cover two parts, so the single guide image is swapped for the two
                 ' guide labels. Moving onto the form or panel swaps it back.
-                pbxModuleGuide.Visible = False
-                pbxModuleGuideEn.Visible = False
                 lblDataGuide_GM.Visible = True
                 lblDataGuide_TM.Visible = True
                 lblDataGuide_or.Visible = True
+                pbxModuleGuide.Visible = False
+                pbxModuleGuideEn.Visible = False
             Else
                 OpenLinkToWebsite("https://www.gps-modules.example/en/support/manuals")
             End If

@@ -56,7 +56,14 @@ Public Class LinkTests
             Dim form As frmGPS_Main = bench.Form
             bench.Connect()
             Assert.True(bench.Until(Function() CInt(bench.Field("ModuleType")) <> 0))
+            ' The pointer on the guide image where the GM label appears, as for a real click; put
+            ' back after, as Mono hangs a later window that opens under it there.
+            Dim rest As Point = Cursor.Position
+            Cursor.Position = form.pnlAppWindow.PointToScreen(New Point(form.lblDataGuide_GM.Left + 25, 60))
+            bench.Pump(0.3)
             Dim printed As String = Bench.Printed(Sub() bench.Handle("pbxModuleGuideEn_MouseUp", Up))
+            bench.Pump(0.3)
+            Cursor.Position = rest
             If guide IsNot Nothing Then
                 Assert.Equal("ShellExecute open " & Site & "/resources/data-guides/" & guide & vbLf, printed)
             Else
