@@ -58,7 +58,7 @@ Partial Public Class frmGPS_Main
     ''' every 49.7 days. Take elapsed time as the difference of two readings rather than by
     ''' comparing absolute values.
     ''' </summary>
-    Public Declare Function GetTickCount Lib "kernel32" () As Long    '   Millisecond timer.
+    Public Declare Function GetTickCount Lib "kernel32" () As UInteger    '   Millisecond timer.
 
     ''' <summary>
     ''' This binds the ANSI entry point, so file names and paths are converted to the system code
