@@ -244,6 +244,7 @@ Partial Public Class frmGPS_Main
                                         cboSelectBaud.Items.Remove(cboSelectBaud.Items(2))
                                         cboRestart.Items.Remove(cboRestart.Items(3))
                                         cboRestart.Text = "Restart"
+                                        blnGetFWversion = False
                                         Init_Tmr.Enabled = False
                                     ElseIf NMEA_Msg.Contains("GSD4e_4.1.2-E3.1_SDK-Locosys F+ 11/07/2012 312") Then
                                         'RXM-GPS-F4

@@ -41,6 +41,9 @@ Public Class ModuleTests
             Assert.Equal(type, CInt(bench.Field("ModuleType")))
             Assert.Equal(bauds, bench.Form.cboSelectBaud.Items.Count)
             Assert.Equal(restarts, bench.Form.cboRestart.Items.Count)
+            ' Once the module is known, the probing timer stays off.
+            bench.Pump(0.5)
+            Assert.False(bench.Form.Init_Tmr.Enabled)
             If type = 3 Then
                 Assert.DoesNotContain("14400", bench.Form.cboSelectBaud.Items.Cast(Of String))
                 Assert.DoesNotContain("Restore Defaults", bench.Form.cboRestart.Items.Cast(Of String))
