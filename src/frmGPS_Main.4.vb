@@ -461,22 +461,22 @@ Partial Public Class frmGPS_Main
             ' of the Xor.
             CharNum = CharNum + 1
             'Loop to read characters in message for checksum calculation
-            While (CharNum < Lngth) And (mssg(CharNum) <> "*")
+            While (CharNum < Lngth) AndAlso (mssg(CharNum) <> "*")
                 CharAsc = Asc(mssg(CharNum))
                 CalcSum = CalcSum Xor CharAsc
                 CharNum = CharNum + 1
             End While
             'Test that end of statement at *
-            If mssg(CharNum) = "*" Then
+            If (CharNum < Lngth) AndAlso (mssg(CharNum) = "*") Then
                 'Extract received checksum after * and convert from hex to integer
                 mssg = Mid(mssg, CharNum + 2, 2)
                 ' Mid is 1-based while CharNum is the 0-based index of "*", so CharNum + 2 starts
                 ' just after the asterisk. For "$AB*03" & vbCrLf, "*" is at index 3 and
                 ' Mid(mssg, 5, 2) gives "03", without the CR/LF, which matches "A" (&H41) Xor "B"
                 ' (&H42) = &H03.
-                CheckSum = Convert.ToInt32(CDec("&H" & mssg))
-                'Compare calculated to checksum value
-                If (CheckSum = CalcSum) Then
+                'Compare calculated to checksum value; text that is not hex, such as a cut-off
+                'checksum, never matches
+                If Integer.TryParse(mssg, Globalization.NumberStyles.AllowHexSpecifier, Nothing, CheckSum) AndAlso (CheckSum = CalcSum) Then
                     CalcChecksum = True
                 End If
             End If

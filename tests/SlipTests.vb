@@ -5,9 +5,11 @@
 Public Class SlipTests
 
     <Fact>
-    Public Sub Checksum_SentenceWithAWrongChecksumIsDropped()
+    Public Sub Checksum_SentenceWithAWrongOrNoChecksumIsDropped()
         Dim nmea As String = "$GPGGA,123519.00,4807.0380,N,01131.0000,E,1,05,0.9,545.4,M,46.9,M,,*64" & vbLf &
-                             "$GPRMC,123519.00,A,3000.0000,S,02000.0000,W,000.0,000.0,230394,,,A*00" & vbLf
+                             "$GPRMC,123519.00,A,3000.0000,S,02000.0000,W,000.0,000.0,230394,,,A*00" & vbLf &
+                             "$GPRMC,123519.00,A,3000.0000,S,02000.0000,W,000.0,000.0,230394,,,A" & vbLf &
+                             "$GPRMC,123519.00,A,3000.0000,S,02000.0000,W,000.0,000.0,230394,,,A*1" & vbLf
         Using bench As New Bench(Bench.MDEV, nmea)
             bench.Connect()
             Assert.True(bench.Until(Function() bench.Form.lblLatitude.Text <> ""))
