@@ -101,6 +101,8 @@ Err_Handler:
         ' Busy-waits while pumping messages, so other event handlers can run before this returns.
         Do While Finish > Start
             Start = GetTickCount()
+            ' A reading below the first one has wrapped past zero, so it is counted on from 2^32.
+            If Start < Finish - MilliSeconds Then Start += 4294967296L
             My.Application.DoEvents()
         Loop
 Resume_Here:
