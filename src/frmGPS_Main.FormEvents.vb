@@ -116,24 +116,24 @@ Err_Handler:
 
 
     Private Sub Load_COM_Ports()
-        Dim counter As Integer = 0
-        Dim counttwo As Integer = 0
+        Dim PortNum As Integer = 0
+        Dim PortsFound As Integer = 0
         Cursor = Cursors.WaitCursor
         cboPortList.Items.Clear()
         ' Tries COM1 through COM255. Only ports that open are listed, so ports held by another
         ' program are left out.
-        Do Until counter >= 255
-            counttwo += 1
-            counter += 1
+        Do Until PortNum >= 255
+            PortsFound += 1
+            PortNum += 1
             Try
                 ' SerialPort rejects a PortName change while it is open, so it is closed first.
                 USB_VCP.Close()
-                USB_VCP.PortName = "COM" & counter
+                USB_VCP.PortName = "COM" & PortNum
                 USB_VCP.Open()
                 cboPortList.Items.Add(USB_VCP.PortName)
 
             Catch ex As Exception
-                counttwo -= 1
+                PortsFound -= 1
                 cboPortList.Items.Remove(USB_VCP.PortName)
 
             End Try
@@ -141,7 +141,7 @@ Err_Handler:
         USB_VCP.Close()
         ' Selects the last port found, or -1 (no selection) if none opened. Setting the index
         ' raises SelectedIndexChanged, which connects to that port.
-        cboPortList.SelectedIndex = (counttwo - 1)
+        cboPortList.SelectedIndex = (PortsFound - 1)
         Cursor = Cursors.Default
 
     End Sub
@@ -154,7 +154,7 @@ Err_Handler:
     ''' This handles SelectedIndexChanged, so a selection made in code reconnects too, not only one
     ''' made by the user.
     ''' </summary>
-    Private Sub cboPortList_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboPortList.SelectedIndexChanged
+    Private Sub cboPortList_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboPortList.SelectedIndexChanged
         Cursor = Cursors.WaitCursor
         Try
             USB_VCP.Close()

@@ -35,13 +35,13 @@ Partial Public Class frmGPS_Main
             MessageBox.Show(ex.Message.ToString, "Error")
         End Try
     End Sub
-    Private Sub pbxEvalKitGuide_MouseEnter(sender As Object, e As EventArgs) Handles pbxSystemManual.MouseEnter
+    Private Sub pbxSystemManual_MouseEnter(sender As Object, e As EventArgs) Handles pbxSystemManual.MouseEnter
         pbxSystemManual.SendToBack()
     End Sub
-    Private Sub pbxEvalKitGuideEn_MouseLeave(sender As Object, e As EventArgs) Handles pbxSystemManualEn.MouseLeave
+    Private Sub pbxSystemManualEn_MouseLeave(sender As Object, e As EventArgs) Handles pbxSystemManualEn.MouseLeave
         pbxSystemManualEn.SendToBack()
     End Sub
-    Private Sub pbxEvalKitGuideEn_MouseUp(sender As Object, e As MouseEventArgs) Handles pbxSystemManualEn.MouseUp
+    Private Sub pbxSystemManualEn_MouseUp(sender As Object, e As MouseEventArgs) Handles pbxSystemManualEn.MouseUp
         Try
             OpenLinkToWebsite("https://www.gps-modules.example/resources/data-guides/mdev-gps.pdf")
         Catch ex As Exception
@@ -142,16 +142,10 @@ Partial Public Class frmGPS_Main
 
         Dim EndPos As Int32 = 0
         Dim StartPos As Int32 = 0
-        Dim EndCr As Int32 = 0
-        Dim LL_Type As String = ""
+        Dim Msg_Prefix As String = ""
         Dim Msg_Type As String = ""
-        Dim Msg_Test As String = ""
         Dim Msg_Num As String = ""
-        Dim Msg_Qty As String = ""
         Dim ReadBuffer As String = ""
-        Dim i As Integer = 0
-        Dim CharTotal As Integer = 0
-        Dim CalcSum As Integer = 0
         If USB_VCP.IsOpen = True Then
 
             ' Init_Tmr is re-enabled on every tick while blnGetFWversion is set, until a firmware
@@ -286,7 +280,6 @@ Partial Public Class frmGPS_Main
                             Else
                                 ' Characters 2-3 are the talker and 4-6 the sentence type, e.g.
                                 ' "$GPGGA" gives "GP" and "GGA". Only the type selects the slot.
-                                Msg_Test = Mid(NMEA_Msg, 2, 2)
                                 Msg_Type = Mid(NMEA_Msg, 4, 3)
                                 Select Case Msg_Type
                                     Case "GGA"
@@ -301,20 +294,20 @@ Partial Public Class frmGPS_Main
                                             NMEA_GSA = NMEA_GSA & NMEA_Msg
                                         End If
                                     Case "GSV"
-                                        ' For "$GPGSV,3,1,12,...", LL_Type is "GPGSV,3,1" and
-                                        ' Msg_Qty is "1", the sentence number. These positions
+                                        ' For "$GPGSV,3,1,12,...", Msg_Prefix is "GPGSV,3,1" and
+                                        ' Msg_Num is "1", the sentence number. These positions
                                         ' hold only while the total field is a single digit.
-                                        LL_Type = Mid(NMEA_Msg, 2, 9)
-                                        Msg_Qty = Mid(NMEA_Msg, 10, 1)
+                                        Msg_Prefix = Mid(NMEA_Msg, 2, 9)
+                                        Msg_Num = Mid(NMEA_Msg, 10, 1)
                                         ' A GSV group is collected only from its sentence number
                                         ' 1. Later parts are added only if their talker, type,
                                         ' total and number prefix is not already present.
                                         If NMEA_GSV = "" Then
-                                            If Msg_Qty = "1" Then
+                                            If Msg_Num = "1" Then
                                                 NMEA_GSV = NMEA_GSV & NMEA_Msg
                                             End If
                                         Else
-                                            If Not NMEA_GSV.Contains(LL_Type) Then
+                                            If Not NMEA_GSV.Contains(Msg_Prefix) Then
                                                 NMEA_GSV = NMEA_GSV & NMEA_Msg
                                             End If
                                         End If

@@ -37,7 +37,7 @@ Public Class LinkTests
                 Sub()
                     bench.Handle("pbxBeltaroWebsiteEn_MouseUp", Up)
                     bench.Handle("pbxSoftwareHelpEn_MouseUp", Up)
-                    bench.Handle("pbxEvalKitGuideEn_MouseUp", Up)
+                    bench.Handle("pbxSystemManualEn_MouseUp", Up)
                     bench.Handle("pbxModuleGuideEn_MouseUp", Up)
                 End Sub)
             Assert.Equal("ShellExecute open " & Site & vbLf &
