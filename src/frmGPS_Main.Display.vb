@@ -187,47 +187,47 @@ Partial Public Class frmGPS_Main
         If (TotSat > 28) Then
             ' PrevSatDisplay records the band last laid out. The labels are moved only when the
             ' band changes, so repeated calls in the same band do nothing.
-            If (PrevSatDisplay <> 6) Then
-                PrevSatDisplay = 6
+            If (PrevSatDisplay <> SatDsply32) Then
+                PrevSatDisplay = SatDsply32
                 ChngeLoc = True
                 LeftInc = 18
                 Width = 19
             End If
         ElseIf (TotSat > 24) Then
-            If (PrevSatDisplay <> 5) Then
-                PrevSatDisplay = 5
+            If (PrevSatDisplay <> SatDsply28) Then
+                PrevSatDisplay = SatDsply28
                 ChngeLoc = True
                 LeftInc = 20
                 Width = 21
             End If
 
         ElseIf (TotSat > 20) Then
-            If (PrevSatDisplay <> 4) Then
-                PrevSatDisplay = 4
+            If (PrevSatDisplay <> SatDsply24) Then
+                PrevSatDisplay = SatDsply24
                 ChngeLoc = True
                 LeftInc = 23
                 Width = 24
             End If
 
         ElseIf (TotSat > 16) Then
-            If (PrevSatDisplay <> 3) Then
-                PrevSatDisplay = 3
+            If (PrevSatDisplay <> SatDsply20) Then
+                PrevSatDisplay = SatDsply20
                 ChngeLoc = True
                 LeftInc = 28
                 Width = 29
             End If
 
         ElseIf (TotSat > 12) Then
-            If (PrevSatDisplay <> 2) Then
-                PrevSatDisplay = 2
+            If (PrevSatDisplay <> SatDsply16) Then
+                PrevSatDisplay = SatDsply16
                 ChngeLoc = True
                 LeftInc = 35
                 Width = 36
             End If
 
         Else
-            If (PrevSatDisplay <> 1) Then
-                PrevSatDisplay = 1
+            If (PrevSatDisplay <> SatDsply12) Then
+                PrevSatDisplay = SatDsply12
                 ChngeLoc = True
                 LeftInc = 46
                 Width = 47
@@ -529,7 +529,7 @@ Partial Public Class frmGPS_Main
             ' other bands use 3, 184 and 605. Only bands 5 and 6 reduce the font, to 6.75 and 6
             ' points.
             Select Case PrevSatDisplay
-                Case 6
+                Case SatDsply32
                     lblC_No.Left = 3
                     lblAz.Left = 3
                     lblEl.Left = 3
@@ -537,7 +537,7 @@ Partial Public Class frmGPS_Main
                     pnlSatChart.Width = 605
                     pnlSatChart.Location = New Point(184, 96)
                     SetFontSize(6)
-                Case 5
+                Case SatDsply28
                     lblC_No.Left = 3
                     lblAz.Left = 3
                     lblEl.Left = 3
@@ -545,7 +545,7 @@ Partial Public Class frmGPS_Main
                     pnlSatChart.Width = 605
                     pnlSatChart.Location = New Point(184, 96)
                     SetFontSize(6.75F)
-                Case 4
+                Case SatDsply24
                     lblC_No.Left = 1
                     lblAz.Left = 1
                     lblEl.Left = 1
@@ -553,7 +553,7 @@ Partial Public Class frmGPS_Main
                     pnlSatChart.Width = 601
                     pnlSatChart.Location = New Point(186, 96)
                     SetFontSize(8.25F)
-                Case 3
+                Case SatDsply20
                     lblC_No.Left = 3
                     lblAz.Left = 3
                     lblEl.Left = 3
@@ -561,7 +561,7 @@ Partial Public Class frmGPS_Main
                     pnlSatChart.Width = 605
                     pnlSatChart.Location = New Point(184, 96)
                     SetFontSize(8.25F)
-                Case 2
+                Case SatDsply16
                     lblC_No.Left = 3
                     lblAz.Left = 3
                     lblEl.Left = 3
@@ -569,7 +569,7 @@ Partial Public Class frmGPS_Main
                     pnlSatChart.Width = 605
                     pnlSatChart.Location = New Point(184, 96)
                     SetFontSize(8.25F)
-                Case 1
+                Case SatDsply12
                     lblC_No.Left = 1
                     lblAz.Left = 1
                     lblEl.Left = 1

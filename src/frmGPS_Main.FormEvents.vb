@@ -183,18 +183,18 @@ Err_Handler:
             ' sent is never overwritten.
             If WriteCmd = "" Then
                 ModuleTest += 1
-                If ModuleTest = 1 Then
+                If ModuleTest = SF3 Then
                     ' The two hex digits after '*' are the NMEA checksum, the XOR of every
                     ' character between '$' and '*'. For "PMTK101" this gives 0x32. Any change to
                     ' the payload needs a new checksum.
                     WriteCmd = "$PLSC,201*13" & vbCrLf
                     Exit Sub
                 End If
-                If ModuleTest = 2 Then
+                If ModuleTest = SF4 Then
                     WriteCmd = "$PSRF125*21" & vbCrLf
                     Exit Sub
                 End If
-                If ModuleTest = 3 Then
+                If ModuleTest = MTK Then
                     WriteCmd = "$PMTK605*31" & vbCrLf
                     Exit Sub
                 End If
@@ -254,8 +254,8 @@ Err_Handler:
     Private Sub cboRestart_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboRestart.SelectedIndexChanged
 
         lblRdData.Text = ""
-        ' Type 3 offers no Restore Defaults here, so that choice leaves WriteCmd unchanged.
-        If ModuleType = 3 Then
+        ' R4 offers no Restore Defaults here, so that choice leaves WriteCmd unchanged.
+        If ModuleType = R4 Then
             If cboRestart.Text = "Hot Start" Then
                 ' Only the last field changes between restart types, and the checksum changes with
                 ' it. Going from field 1 to 2 XORs the sum with 0x03, so 1A becomes 19.
@@ -265,7 +265,7 @@ Err_Handler:
             ElseIf cboRestart.Text = "Cold Start" Then
                 WriteCmd = "$PSRF101,0,0,0,96000,0,0,12,4*1F" & vbCrLf
             End If
-        ElseIf ModuleType = 1 Or ModuleType = 2 Or ModuleType = 4 Then
+        ElseIf ModuleType = SR Or ModuleType = SG Or ModuleType = F4 Then
             If cboRestart.Text = "Hot Start" Then
                 WriteCmd = "$PSRF101,0,0,0,96000,0,0,12,1*1A" & vbCrLf
             ElseIf cboRestart.Text = "Warm Start" Then
@@ -275,7 +275,7 @@ Err_Handler:
             ElseIf cboRestart.Text = "Restore Defaults" Then
                 WriteCmd = "$PSRF101,0,0,0,96000,0,0,12,8*13" & vbCrLf
             End If
-        ElseIf ModuleType = 5 Or ModuleType = 6 Or ModuleType = 7 Or ModuleType = 8 Then
+        ElseIf ModuleType = RM Or ModuleType = FM Or ModuleType = GM Or ModuleType = TM Then
             If cboRestart.Text = "Hot Start" Then
                 WriteCmd = "$PMTK101*32" & vbCrLf
             ElseIf cboRestart.Text = "Warm Start" Then
@@ -292,7 +292,7 @@ Err_Handler:
         Dim TmpBaudRate As Integer
         ' Text is converted implicitly, so a non-numeric entry raises an exception here.
         TmpBaudRate = cboSelectBaud.Text
-        If ModuleType = 1 Or ModuleType = 2 Or ModuleType = 3 Or ModuleType = 4 Then
+        If ModuleType = SR Or ModuleType = SG Or ModuleType = R4 Or ModuleType = F4 Then
 
             Select Case TmpBaudRate
                 Case 4800
@@ -312,7 +312,7 @@ Err_Handler:
                     Exit Sub
             End Select
 
-        ElseIf ModuleType = 5 Or ModuleType = 6 Or ModuleType = 7 Or ModuleType = 8 Then
+        ElseIf ModuleType = RM Or ModuleType = FM Or ModuleType = GM Or ModuleType = TM Then
             Select Case TmpBaudRate
                 Case 4800
                     WriteCmd = "$PMTK251,4800*14"

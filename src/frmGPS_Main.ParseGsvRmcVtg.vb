@@ -143,261 +143,261 @@ Partial Public Class frmGPS_Main
                     Me.lblEl_1.Text = El(PlotCount)
                     Me.lblAz_1.Text = Az(PlotCount)
                     Me.lblSNR_1.Text = SNR(PlotCount)
-                    ' Bar geometry: Top is 132 minus twice the SNR and Height is 15 plus twice the
-                    ' SNR, so the bottom edge stays at 147 for any value. Example: SNR 40 gives
-                    ' Top 52 and Height 95. An empty SNR leaves a 15-pixel bar at Top 132. The
-                    ' same formula is repeated in every case below.
+                    ' Bar geometry: Top is SNR_TopVal (132) minus twice the SNR and Height is
+                    ' SNR_HeightVal (15) plus twice the SNR, so the bottom edge stays at 147 for any
+                    ' value. Example: SNR 40 gives Top 52 and Height 95. An empty SNR leaves a
+                    ' 15-pixel bar at Top 132. The same formula is repeated in every case below.
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_1.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_1.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_1.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_1.Height = SNR_HeightVal + PlotHgt * 2
                 Case 1
                     Me.lblSV_2.Text = SV(PlotCount)
                     Me.lblEl_2.Text = El(PlotCount)
                     Me.lblAz_2.Text = Az(PlotCount)
                     Me.lblSNR_2.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_2.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_2.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_2.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_2.Height = SNR_HeightVal + PlotHgt * 2
                 Case 2
                     Me.lblSV_3.Text = SV(PlotCount)
                     Me.lblEl_3.Text = El(PlotCount)
                     Me.lblAz_3.Text = Az(PlotCount)
                     Me.lblSNR_3.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_3.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_3.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_3.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_3.Height = SNR_HeightVal + PlotHgt * 2
                 Case 3
                     Me.lblSV_4.Text = SV(PlotCount)
                     Me.lblEl_4.Text = El(PlotCount)
                     Me.lblAz_4.Text = Az(PlotCount)
                     Me.lblSNR_4.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_4.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_4.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_4.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_4.Height = SNR_HeightVal + PlotHgt * 2
                 Case 4
                     Me.lblSV_5.Text = SV(PlotCount)
                     Me.lblEl_5.Text = El(PlotCount)
                     Me.lblAz_5.Text = Az(PlotCount)
                     Me.lblSNR_5.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_5.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_5.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_5.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_5.Height = SNR_HeightVal + PlotHgt * 2
                 Case 5
                     Me.lblSV_6.Text = SV(PlotCount)
                     Me.lblEl_6.Text = El(PlotCount)
                     Me.lblAz_6.Text = Az(PlotCount)
                     Me.lblSNR_6.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_6.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_6.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_6.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_6.Height = SNR_HeightVal + PlotHgt * 2
                 Case 6
                     Me.lblSV_7.Text = SV(PlotCount)
                     Me.lblEl_7.Text = El(PlotCount)
                     Me.lblAz_7.Text = Az(PlotCount)
                     Me.lblSNR_7.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_7.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_7.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_7.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_7.Height = SNR_HeightVal + PlotHgt * 2
                 Case 7
                     Me.lblSV_8.Text = SV(PlotCount)
                     Me.lblEl_8.Text = El(PlotCount)
                     Me.lblAz_8.Text = Az(PlotCount)
                     Me.lblSNR_8.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_8.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_8.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_8.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_8.Height = SNR_HeightVal + PlotHgt * 2
                 Case 8
                     Me.lblSV_9.Text = SV(PlotCount)
                     Me.lblEl_9.Text = El(PlotCount)
                     Me.lblAz_9.Text = Az(PlotCount)
                     Me.lblSNR_9.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_9.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_9.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_9.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_9.Height = SNR_HeightVal + PlotHgt * 2
                 Case 9
                     Me.lblSV_10.Text = SV(PlotCount)
                     Me.lblEl_10.Text = El(PlotCount)
                     Me.lblAz_10.Text = Az(PlotCount)
                     Me.lblSNR_10.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_10.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_10.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_10.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_10.Height = SNR_HeightVal + PlotHgt * 2
                 Case 10
                     Me.lblSV_11.Text = SV(PlotCount)
                     Me.lblEl_11.Text = El(PlotCount)
                     Me.lblAz_11.Text = Az(PlotCount)
                     Me.lblSNR_11.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_11.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_11.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_11.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_11.Height = SNR_HeightVal + PlotHgt * 2
                 Case 11
                     Me.lblSV_12.Text = SV(PlotCount)
                     Me.lblEl_12.Text = El(PlotCount)
                     Me.lblAz_12.Text = Az(PlotCount)
                     Me.lblSNR_12.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_12.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_12.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_12.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_12.Height = SNR_HeightVal + PlotHgt * 2
                 Case 12
                     Me.lblSV_13.Text = SV(PlotCount)
                     Me.lblEl_13.Text = El(PlotCount)
                     Me.lblAz_13.Text = Az(PlotCount)
                     Me.lblSNR_13.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_13.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_13.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_13.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_13.Height = SNR_HeightVal + PlotHgt * 2
                 Case 13
                     Me.lblSV_14.Text = SV(PlotCount)
                     Me.lblEl_14.Text = El(PlotCount)
                     Me.lblAz_14.Text = Az(PlotCount)
                     Me.lblSNR_14.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_14.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_14.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_14.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_14.Height = SNR_HeightVal + PlotHgt * 2
                 Case 14
                     Me.lblSV_15.Text = SV(PlotCount)
                     Me.lblEl_15.Text = El(PlotCount)
                     Me.lblAz_15.Text = Az(PlotCount)
                     Me.lblSNR_15.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_15.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_15.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_15.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_15.Height = SNR_HeightVal + PlotHgt * 2
                 Case 15
                     Me.lblSV_16.Text = SV(PlotCount)
                     Me.lblEl_16.Text = El(PlotCount)
                     Me.lblAz_16.Text = Az(PlotCount)
                     Me.lblSNR_16.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_16.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_16.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_16.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_16.Height = SNR_HeightVal + PlotHgt * 2
                 Case 16
                     Me.lblSV_17.Text = SV(PlotCount)
                     Me.lblEl_17.Text = El(PlotCount)
                     Me.lblAz_17.Text = Az(PlotCount)
                     Me.lblSNR_17.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_17.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_17.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_17.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_17.Height = SNR_HeightVal + PlotHgt * 2
                 Case 17
                     Me.lblSV_18.Text = SV(PlotCount)
                     Me.lblEl_18.Text = El(PlotCount)
                     Me.lblAz_18.Text = Az(PlotCount)
                     Me.lblSNR_18.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_18.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_18.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_18.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_18.Height = SNR_HeightVal + PlotHgt * 2
                 Case 18
                     Me.lblSV_19.Text = SV(PlotCount)
                     Me.lblEl_19.Text = El(PlotCount)
                     Me.lblAz_19.Text = Az(PlotCount)
                     Me.lblSNR_19.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_19.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_19.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_19.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_19.Height = SNR_HeightVal + PlotHgt * 2
                 Case 19
                     Me.lblSV_20.Text = SV(PlotCount)
                     Me.lblEl_20.Text = El(PlotCount)
                     Me.lblAz_20.Text = Az(PlotCount)
                     Me.lblSNR_20.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_20.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_20.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_20.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_20.Height = SNR_HeightVal + PlotHgt * 2
                 Case 20
                     Me.lblSV_21.Text = SV(PlotCount)
                     Me.lblEl_21.Text = El(PlotCount)
                     Me.lblAz_21.Text = Az(PlotCount)
                     Me.lblSNR_21.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_21.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_21.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_21.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_21.Height = SNR_HeightVal + PlotHgt * 2
                 Case 21
                     Me.lblSV_22.Text = SV(PlotCount)
                     Me.lblEl_22.Text = El(PlotCount)
                     Me.lblAz_22.Text = Az(PlotCount)
                     Me.lblSNR_22.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_22.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_22.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_22.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_22.Height = SNR_HeightVal + PlotHgt * 2
                 Case 22
                     Me.lblSV_23.Text = SV(PlotCount)
                     Me.lblEl_23.Text = El(PlotCount)
                     Me.lblAz_23.Text = Az(PlotCount)
                     Me.lblSNR_23.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_23.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_23.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_23.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_23.Height = SNR_HeightVal + PlotHgt * 2
                 Case 23
                     Me.lblSV_24.Text = SV(PlotCount)
                     Me.lblEl_24.Text = El(PlotCount)
                     Me.lblAz_24.Text = Az(PlotCount)
                     Me.lblSNR_24.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_24.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_24.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_24.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_24.Height = SNR_HeightVal + PlotHgt * 2
                 Case 24
                     Me.lblSV_25.Text = SV(PlotCount)
                     Me.lblEl_25.Text = El(PlotCount)
                     Me.lblAz_25.Text = Az(PlotCount)
                     Me.lblSNR_25.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_25.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_25.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_25.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_25.Height = SNR_HeightVal + PlotHgt * 2
                 Case 25
                     Me.lblSV_26.Text = SV(PlotCount)
                     Me.lblEl_26.Text = El(PlotCount)
                     Me.lblAz_26.Text = Az(PlotCount)
                     Me.lblSNR_26.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_26.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_26.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_26.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_26.Height = SNR_HeightVal + PlotHgt * 2
                 Case 26
                     Me.lblSV_27.Text = SV(PlotCount)
                     Me.lblEl_27.Text = El(PlotCount)
                     Me.lblAz_27.Text = Az(PlotCount)
                     Me.lblSNR_27.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_27.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_27.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_27.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_27.Height = SNR_HeightVal + PlotHgt * 2
                 Case 27
                     Me.lblSV_28.Text = SV(PlotCount)
                     Me.lblEl_28.Text = El(PlotCount)
                     Me.lblAz_28.Text = Az(PlotCount)
                     Me.lblSNR_28.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_28.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_28.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_28.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_28.Height = SNR_HeightVal + PlotHgt * 2
                 Case 28
                     Me.lblSV_29.Text = SV(PlotCount)
                     Me.lblEl_29.Text = El(PlotCount)
                     Me.lblAz_29.Text = Az(PlotCount)
                     Me.lblSNR_29.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_29.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_29.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_29.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_29.Height = SNR_HeightVal + PlotHgt * 2
                 Case 29
                     Me.lblSV_30.Text = SV(PlotCount)
                     Me.lblEl_30.Text = El(PlotCount)
                     Me.lblAz_30.Text = Az(PlotCount)
                     Me.lblSNR_30.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_30.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_30.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_30.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_30.Height = SNR_HeightVal + PlotHgt * 2
                 Case 30
                     Me.lblSV_31.Text = SV(PlotCount)
                     Me.lblEl_31.Text = El(PlotCount)
                     Me.lblAz_31.Text = Az(PlotCount)
                     Me.lblSNR_31.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_31.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_31.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_31.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_31.Height = SNR_HeightVal + PlotHgt * 2
                 Case 31
                     Me.lblSV_32.Text = SV(PlotCount)
                     Me.lblEl_32.Text = El(PlotCount)
                     Me.lblAz_32.Text = Az(PlotCount)
                     Me.lblSNR_32.Text = SNR(PlotCount)
                     If (SNR(PlotCount) = "") Then PlotHgt = 0 Else PlotHgt = CInt(SNR(PlotCount))
-                    lblSNR_32.Top = CInt(132 - (PlotHgt * 2.0))
-                    lblSNR_32.Height = CInt(15 + (PlotHgt * 2.0))
+                    lblSNR_32.Top = SNR_TopVal - PlotHgt * 2
+                    lblSNR_32.Height = SNR_HeightVal + PlotHgt * 2
             End Select
         Next PlotCount
 

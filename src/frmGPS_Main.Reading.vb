@@ -59,19 +59,19 @@ Partial Public Class frmGPS_Main
     ''' </summary>
     Private Sub pbxModuleGuideEn_MouseUp(sender As Object, e As MouseEventArgs) Handles pbxModuleGuideEn.MouseUp
         Try
-            If ModuleType = 1 Then
+            If ModuleType = SR Then
                 OpenLinkToWebsite("https://www.gps-modules.example/resources/data-guides/rxm-gps-sr.pdf")
-            ElseIf ModuleType = 2 Then
+            ElseIf ModuleType = SG Then
                 OpenLinkToWebsite("https://www.gps-modules.example/resources/data-guides/rxm-gps-sg.pdf")
-            ElseIf ModuleType = 3 Then
+            ElseIf ModuleType = R4 Then
                 OpenLinkToWebsite("https://www.gps-modules.example/resources/data-guides/rxm-gps-r4.pdf")
-            ElseIf ModuleType = 4 Then
+            ElseIf ModuleType = F4 Then
                 OpenLinkToWebsite("https://www.gps-modules.example/resources/data-guides/rxm-gps-f4.pdf")
-            ElseIf ModuleType = 5 Then
+            ElseIf ModuleType = RM Then
                 OpenLinkToWebsite("https://www.gps-modules.example/resources/data-guides/rxm-gps-rm.pdf")
-            ElseIf ModuleType = 6 Then
+            ElseIf ModuleType = FM Then
                 OpenLinkToWebsite("https://www.gps-modules.example/resources/data-guides/rxm-gps-fm.pdf")
-            ElseIf ModuleType = 7 Or ModuleType = 8 Then
+            ElseIf ModuleType = GM Or ModuleType = TM Then
                 ' These types cover two parts, so the single guide image is swapped for the two
                 ' guide labels. Moving onto the form or panel swaps it back.
                 lblDataGuide_GM.Visible = True
@@ -216,12 +216,12 @@ Partial Public Class frmGPS_Main
                                 If NMEA_Msg.Contains("$PLSR,201") Then  'MDEV Check //Start
                                     If NMEA_Msg.Contains("GSW3.5.0_3.5.00.00-SDK-3EP2.01A ,B20101011.9600BPS.LS20026.STANDARD") Then
                                         'MDEV-GPS
-                                        ModuleType = 1
+                                        ModuleType = SR
                                         blnGetFWversion = False
                                         Init_Tmr.Enabled = False
                                     ElseIf NMEA_Msg.Contains("GSW3.5.0_3.5.00.00-SDK-3EP2.01A ,B20101223.9600BPS.CUSTOMIO.BELTARO") Then
                                         'MDEV-GPS-CI
-                                        ModuleType = 2
+                                        ModuleType = SG
                                         blnGetFWversion = False
                                         Init_Tmr.Enabled = False
                                     Else
@@ -232,7 +232,7 @@ Partial Public Class frmGPS_Main
                                 ElseIf NMEA_Msg.Contains("$PSRF195") Then  'FS4/FM4-GPS Module Check //Start
                                     If NMEA_Msg.Contains("GSD4e_4.1.3-P1_RPATCH.03 12/11/2015") Then
                                         'RXM-GPS-R4
-                                        ModuleType = 3
+                                        ModuleType = R4
                                         ' Items are removed by index, so this depends on the order
                                         ' in which the baud and restart lists are filled.
                                         cboSelectBaud.Items.Remove(cboSelectBaud.Items(2))
@@ -243,7 +243,7 @@ Partial Public Class frmGPS_Main
                                     ElseIf NMEA_Msg.Contains("GSD4e_4.1.2-E3.1_SDK-Locosys F+ 11/07/2012 312") Then
                                         'RXM-GPS-F4
                                         cboSelectBaud.Items.Remove(cboSelectBaud.Items(2))
-                                        ModuleType = 4
+                                        ModuleType = F4
                                         blnGetFWversion = False
                                         Init_Tmr.Enabled = False
                                     Else
@@ -256,17 +256,17 @@ Partial Public Class frmGPS_Main
                                     ' first match in the order 3337, 3339, 3333 decides the type.
                                     If NMEA_Msg.Contains("3337") Then
                                         'RXM-GPS-RM
-                                        ModuleType = 5
+                                        ModuleType = RM
                                         blnGetFWversion = False
                                         Init_Tmr.Enabled = False
                                     ElseIf NMEA_Msg.Contains("3339") Then
                                         'RXM-GPS-FM
-                                        ModuleType = 6
+                                        ModuleType = FM
                                         blnGetFWversion = False
                                         Init_Tmr.Enabled = False
                                     ElseIf NMEA_Msg.Contains("3333") Then
                                         'RXM-GPS-GM/TM
-                                        ModuleType = 7
+                                        ModuleType = GM
                                         blnGetFWversion = False
                                         Init_Tmr.Enabled = False
                                     Else

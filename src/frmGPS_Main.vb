@@ -80,7 +80,7 @@ Partial Public Class frmGPS_Main
 
     '   Width of forms main application window.
 
-    ' Read Mode Constants
+    ' Module Type Constants (ModuleType)
     Private Const SR As Integer = 1       '   Standard Read Mode (NMEA Messages).
     Private Const SG As Integer = 2       '   One NMEA GSV message per second.
     Private Const R4 As Integer = 3       '   Read FW4.XX Custom ASCII
