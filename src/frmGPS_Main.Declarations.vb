@@ -1,8 +1,6 @@
 Partial Public Class frmGPS_Main
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
 #Region "Variable Declarations"
 
     'Global NMEA variables

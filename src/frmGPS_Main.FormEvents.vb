@@ -8,9 +8,6 @@ Imports System.Text
 Partial Public Class frmGPS_Main
     Inherits System.Windows.Forms.Form
 
-#Region "Controls"
-#End Region
-
 #Region "Form Close/Exit/Load"
     Private Sub SafeDisconnect()
         ' Precondition: comPortStream must be set, because GC.SuppressFinalize throws on Nothing.
@@ -413,19 +410,17 @@ Err_Handler:
             FilePath = LSet(System.Environment.CurrentDirectory, 3)
             ShellExecute(0, Nothing, sb.ToString(), Nothing, FilePath, 1)
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString(), "Error")
+            MessageBox.Show(ex.Message, "Error")
         End Try
     End Sub
 
     Private Sub OpenLinkToWebsite(ByVal URL As String)
         Dim FilePath As String
-        Dim er As Exception
         Try
             FilePath = LSet(System.Environment.CurrentDirectory, 3)
             ShellExecute(0, Nothing, URL, Nothing, FilePath, 1)
         Catch ex As Exception
-            er = ex
-            MessageBox.Show(er.Message.ToString(), "Error")
+            MessageBox.Show(ex.Message, "Error")
         End Try
     End Sub
 

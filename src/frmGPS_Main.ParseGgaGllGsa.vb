@@ -1,12 +1,6 @@
 Partial Public Class frmGPS_Main
     Inherits System.Windows.Forms.Form
 
-    'Variables for NMEA sentances
-    'Variables to hold GGA data
-    'Variables to hold GLL data
-    'Variables to hold GSA data
-    'Variables to hold GSV data
-
     Private Sub Parse_GGA()
         ' Any error makes execution continue with the next statement, so a bad field leaves its
         ' label with the previous or partial text while later fields still update.

@@ -3,10 +3,6 @@ Imports System.Threading
 Partial Public Class frmGPS_Main
     Inherits System.Windows.Forms.Form
 
-#Region "Declarations"
-
-#End Region
-
 #Region "Picture Box Button Clicks"
     Private Sub pbxBeltaroWebsiteEn_MouseLeave(sender As Object, e As EventArgs) Handles pbxBeltaroWebsiteEn.MouseLeave
         pbxBeltaroWebsiteEn.SendToBack()
@@ -15,7 +11,7 @@ Partial Public Class frmGPS_Main
         Try
             OpenLinkToWebsite("https://www.gps-modules.example")
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, "Error")
+            MessageBox.Show(ex.Message, "Error")
         End Try
     End Sub
     ''' <summary>
@@ -32,7 +28,7 @@ Partial Public Class frmGPS_Main
         Try
             OpenLinkToWebsite("https://www.gps-modules.example/resources/data-guides/mdev-gps_software.pdf")
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, "Error")
+            MessageBox.Show(ex.Message, "Error")
         End Try
     End Sub
     Private Sub pbxSystemManual_MouseEnter(sender As Object, e As EventArgs) Handles pbxSystemManual.MouseEnter
@@ -45,7 +41,7 @@ Partial Public Class frmGPS_Main
         Try
             OpenLinkToWebsite("https://www.gps-modules.example/resources/data-guides/mdev-gps.pdf")
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, "Error")
+            MessageBox.Show(ex.Message, "Error")
         End Try
     End Sub
     Private Sub pbxModuleGuide_MouseEnter(sender As Object, e As EventArgs) Handles pbxModuleGuide.MouseEnter
@@ -83,7 +79,7 @@ Partial Public Class frmGPS_Main
                 OpenLinkToWebsite("https://www.gps-modules.example/en/support/manuals")
             End If
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, "Error")
+            MessageBox.Show(ex.Message, "Error")
         End Try
     End Sub
 #End Region
@@ -116,7 +112,7 @@ Partial Public Class frmGPS_Main
         Try
             OpenLinkToWebsite("https://www.gps-modules.example/resources/data-guides/rxm-gnss-gm.pdf")
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, "Error")
+            MessageBox.Show(ex.Message, "Error")
         End Try
     End Sub
     Private Sub lblDataGuide_TM_MouseEnter(sender As Object, e As EventArgs) Handles lblDataGuide_TM.MouseEnter
@@ -129,7 +125,7 @@ Partial Public Class frmGPS_Main
         Try
             OpenLinkToWebsite("https://www.gps-modules.example/resources/data-guides/rxm-gnss-tm.pdf")
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, "Error")
+            MessageBox.Show(ex.Message, "Error")
         End Try
     End Sub
 #End Region
@@ -567,7 +563,6 @@ Partial Public Class frmGPS_Main
         Dim hh As String = ""
         Dim mm As String = ""
         Dim ss As String = ""
-        Dim ss2 As String = ""
 
         ' The input is hhmmss with optional fractional seconds, which are dropped, e.g.
         ' "123519.00" gives "12:35:19 (UTC)".
@@ -580,15 +575,12 @@ Partial Public Class frmGPS_Main
 
     Private Function ConvLocTime(ByVal value As String) As String
         'Convert UTC time into Local time
-        Dim LT As TimeZone = TimeZone.CurrentTimeZone   'current system local time
-        Dim t As DateTime = DateTime.Now
-        Dim local As TimeSpan = LT.GetUtcOffset(t)      'time difference between UTC and local time
+        Dim local As TimeSpan = TimeZone.CurrentTimeZone.GetUtcOffset(DateTime.Now)      'time difference between UTC and local time
         Dim hh As String = ""                           'hours of time
         Dim mm As String = ""                           'minutes of time
         Dim ss As String = ""                           'seconds of time
         Dim period As String = ""
         Dim hhnum As Int32 = 0
-        Dim lTime As String = ""
 
         hh = LSet(value, 2)
         mm = Mid(value, 3, 2)
@@ -625,8 +617,7 @@ Partial Public Class frmGPS_Main
         End If
 
         hh = CStr(hhnum)
-        lTime = hh & ":" & mm & ":" & ss & " " & period
-        ConvLocTime = lTime
+        ConvLocTime = hh & ":" & mm & ":" & ss & " " & period
     End Function
 
     ''' <summary>

@@ -773,9 +773,8 @@ Partial Public Class frmGPS_Main
 
             ' The match is plain string equality on the label text, so the SV number passed in
             ' must be written the same way as in the SV labels. For example, "5" does not match a
-            ' label showing "05", and text with a trailing space matches nothing. Case Is = is the
-            ' same test as the plain Case form used for the other rows.
-            Case Is = lblSV_1.Text
+            ' label showing "05", and text with a trailing space matches nothing.
+            Case lblSV_1.Text
                 'Set background color for all labels
                 lblPPS_1.BackColor = clrUsedGreen
                 lblSV_1.BackColor = clrUsedGreen

@@ -68,18 +68,6 @@ Partial Public Class frmGPS_Main
     ''' </summary>
     Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, <MarshalAs(UnmanagedType.LPStr)> ByVal lpOperation As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpFile As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpParameters As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
 
-    '   Firmware variables (NMEA output messages).
-
-    '   Temporary reading buffer.
-
-    '   Next GSV Message.
-
-    '   Read mode as interpreted from buffer.
-
-    '   Previous read mode used (to track current Read Mode and reset buffers accordingly if read mode is changed).
-
-    '   Width of forms main application window.
-
     ' Module Type Constants (ModuleType)
     Private Const SR As Integer = 1       '   Standard Read Mode (NMEA Messages).
     Private Const SG As Integer = 2       '   One NMEA GSV message per second.
@@ -118,18 +106,6 @@ Partial Public Class frmGPS_Main
 
     Private WriteCmd As String
 
-    '   GGA Variables.
-
-    '   GLL Variables.
-
-    '   GSA Variables.
-
-    '   GSV Variables.
-
-    '   RMC Variables
-
-    '   VTG Variables.
-
     '   Tracks whether form has been resized.
     Private blnFormResized As Boolean
 
@@ -142,11 +118,6 @@ Partial Public Class frmGPS_Main
     '   SNR Constants
     Private Const SNR_TopVal As Integer = 132
     Private Const SNR_HeightVal As Integer = 15
-
-    '   Active baud rate of com port (nothing set if inactive).
-
-    '   Indicates that the program should change the serial port based on the list
-    '   selection.
 
     Private comPortStream As Stream
 
