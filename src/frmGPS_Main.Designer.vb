@@ -493,7 +493,7 @@ Partial Class frmGPS_Main
         Me.lblAz.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz.Location = New System.Drawing.Point(1, 146)
         Me.lblAz.Name = "lblAz"
-        Me.lblAz.Size = New System.Drawing.Size(46, SNR_HeightVal)
+        Me.lblAz.Size = New System.Drawing.Size(46, 15)
         Me.lblAz.TabIndex = 406
         Me.lblAz.Text = "Azim"
         Me.lblAz.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -506,7 +506,7 @@ Partial Class frmGPS_Main
         Me.lblEl.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl.Location = New System.Drawing.Point(1, 160)
         Me.lblEl.Name = "lblEl"
-        Me.lblEl.Size = New System.Drawing.Size(46, SNR_HeightVal)
+        Me.lblEl.Size = New System.Drawing.Size(46, 15)
         Me.lblEl.TabIndex = 407
         Me.lblEl.Text = "Elev"
         Me.lblEl.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -518,7 +518,7 @@ Partial Class frmGPS_Main
         Me.lblAz_32.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_32.Location = New System.Drawing.Point(762, 146)
         Me.lblAz_32.Name = "lblAz_32"
-        Me.lblAz_32.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_32.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_32.TabIndex = 515
         Me.lblAz_32.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -529,7 +529,7 @@ Partial Class frmGPS_Main
         Me.lblAz_31.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_31.Location = New System.Drawing.Point(739, 146)
         Me.lblAz_31.Name = "lblAz_31"
-        Me.lblAz_31.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_31.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_31.TabIndex = 514
         Me.lblAz_31.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -540,7 +540,7 @@ Partial Class frmGPS_Main
         Me.lblAz_30.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_30.Location = New System.Drawing.Point(716, 146)
         Me.lblAz_30.Name = "lblAz_30"
-        Me.lblAz_30.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_30.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_30.TabIndex = 513
         Me.lblAz_30.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -551,7 +551,7 @@ Partial Class frmGPS_Main
         Me.lblAz_29.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_29.Location = New System.Drawing.Point(693, 146)
         Me.lblAz_29.Name = "lblAz_29"
-        Me.lblAz_29.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_29.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_29.TabIndex = 512
         Me.lblAz_29.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -562,7 +562,7 @@ Partial Class frmGPS_Main
         Me.lblAz_28.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_28.Location = New System.Drawing.Point(670, 146)
         Me.lblAz_28.Name = "lblAz_28"
-        Me.lblAz_28.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_28.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_28.TabIndex = 511
         Me.lblAz_28.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -573,7 +573,7 @@ Partial Class frmGPS_Main
         Me.lblAz_27.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_27.Location = New System.Drawing.Point(647, 146)
         Me.lblAz_27.Name = "lblAz_27"
-        Me.lblAz_27.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_27.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_27.TabIndex = 510
         Me.lblAz_27.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -584,7 +584,7 @@ Partial Class frmGPS_Main
         Me.lblAz_26.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_26.Location = New System.Drawing.Point(624, 146)
         Me.lblAz_26.Name = "lblAz_26"
-        Me.lblAz_26.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_26.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_26.TabIndex = 509
         Me.lblAz_26.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -595,7 +595,7 @@ Partial Class frmGPS_Main
         Me.lblAz_25.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_25.Location = New System.Drawing.Point(601, 146)
         Me.lblAz_25.Name = "lblAz_25"
-        Me.lblAz_25.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_25.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_25.TabIndex = 508
         Me.lblAz_25.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -606,7 +606,7 @@ Partial Class frmGPS_Main
         Me.lblEl_32.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_32.Location = New System.Drawing.Point(762, 160)
         Me.lblEl_32.Name = "lblEl_32"
-        Me.lblEl_32.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_32.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_32.TabIndex = 523
         Me.lblEl_32.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -617,7 +617,7 @@ Partial Class frmGPS_Main
         Me.lblEl_31.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_31.Location = New System.Drawing.Point(739, 160)
         Me.lblEl_31.Name = "lblEl_31"
-        Me.lblEl_31.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_31.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_31.TabIndex = 522
         Me.lblEl_31.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -628,7 +628,7 @@ Partial Class frmGPS_Main
         Me.lblEl_30.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_30.Location = New System.Drawing.Point(716, 160)
         Me.lblEl_30.Name = "lblEl_30"
-        Me.lblEl_30.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_30.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_30.TabIndex = 521
         Me.lblEl_30.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -639,7 +639,7 @@ Partial Class frmGPS_Main
         Me.lblEl_29.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_29.Location = New System.Drawing.Point(693, 160)
         Me.lblEl_29.Name = "lblEl_29"
-        Me.lblEl_29.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_29.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_29.TabIndex = 520
         Me.lblEl_29.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -650,7 +650,7 @@ Partial Class frmGPS_Main
         Me.lblEl_28.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_28.Location = New System.Drawing.Point(670, 160)
         Me.lblEl_28.Name = "lblEl_28"
-        Me.lblEl_28.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_28.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_28.TabIndex = 519
         Me.lblEl_28.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -661,7 +661,7 @@ Partial Class frmGPS_Main
         Me.lblEl_27.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_27.Location = New System.Drawing.Point(647, 160)
         Me.lblEl_27.Name = "lblEl_27"
-        Me.lblEl_27.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_27.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_27.TabIndex = 518
         Me.lblEl_27.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -672,7 +672,7 @@ Partial Class frmGPS_Main
         Me.lblEl_26.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_26.Location = New System.Drawing.Point(624, 160)
         Me.lblEl_26.Name = "lblEl_26"
-        Me.lblEl_26.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_26.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_26.TabIndex = 517
         Me.lblEl_26.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -683,7 +683,7 @@ Partial Class frmGPS_Main
         Me.lblEl_25.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_25.Location = New System.Drawing.Point(601, 160)
         Me.lblEl_25.Name = "lblEl_25"
-        Me.lblEl_25.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_25.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_25.TabIndex = 516
         Me.lblEl_25.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -694,7 +694,7 @@ Partial Class frmGPS_Main
         Me.lblSV_32.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_32.Location = New System.Drawing.Point(762, 174)
         Me.lblSV_32.Name = "lblSV_32"
-        Me.lblSV_32.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_32.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_32.TabIndex = 507
         Me.lblSV_32.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -705,7 +705,7 @@ Partial Class frmGPS_Main
         Me.lblSV_31.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_31.Location = New System.Drawing.Point(739, 174)
         Me.lblSV_31.Name = "lblSV_31"
-        Me.lblSV_31.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_31.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_31.TabIndex = 506
         Me.lblSV_31.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -716,7 +716,7 @@ Partial Class frmGPS_Main
         Me.lblSV_30.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_30.Location = New System.Drawing.Point(716, 174)
         Me.lblSV_30.Name = "lblSV_30"
-        Me.lblSV_30.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_30.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_30.TabIndex = 505
         Me.lblSV_30.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -727,7 +727,7 @@ Partial Class frmGPS_Main
         Me.lblSV_28.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_28.Location = New System.Drawing.Point(670, 174)
         Me.lblSV_28.Name = "lblSV_28"
-        Me.lblSV_28.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_28.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_28.TabIndex = 503
         Me.lblSV_28.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -738,7 +738,7 @@ Partial Class frmGPS_Main
         Me.lblSV_27.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_27.Location = New System.Drawing.Point(647, 174)
         Me.lblSV_27.Name = "lblSV_27"
-        Me.lblSV_27.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_27.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_27.TabIndex = 502
         Me.lblSV_27.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -749,7 +749,7 @@ Partial Class frmGPS_Main
         Me.lblSV_26.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_26.Location = New System.Drawing.Point(624, 174)
         Me.lblSV_26.Name = "lblSV_26"
-        Me.lblSV_26.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_26.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_26.TabIndex = 501
         Me.lblSV_26.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -760,7 +760,7 @@ Partial Class frmGPS_Main
         Me.lblSV_25.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_25.Location = New System.Drawing.Point(601, 174)
         Me.lblSV_25.Name = "lblSV_25"
-        Me.lblSV_25.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_25.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_25.TabIndex = 500
         Me.lblSV_25.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -771,7 +771,7 @@ Partial Class frmGPS_Main
         Me.lblSV_29.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_29.Location = New System.Drawing.Point(693, 174)
         Me.lblSV_29.Name = "lblSV_29"
-        Me.lblSV_29.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_29.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_29.TabIndex = 504
         Me.lblSV_29.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -882,7 +882,7 @@ Partial Class frmGPS_Main
         Me.lblAz_24.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_24.Location = New System.Drawing.Point(577, 146)
         Me.lblAz_24.Name = "lblAz_24"
-        Me.lblAz_24.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_24.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_24.TabIndex = 490
         Me.lblAz_24.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -893,7 +893,7 @@ Partial Class frmGPS_Main
         Me.lblAz_23.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_23.Location = New System.Drawing.Point(554, 146)
         Me.lblAz_23.Name = "lblAz_23"
-        Me.lblAz_23.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_23.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_23.TabIndex = 487
         Me.lblAz_23.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -904,7 +904,7 @@ Partial Class frmGPS_Main
         Me.lblAz_22.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_22.Location = New System.Drawing.Point(531, 146)
         Me.lblAz_22.Name = "lblAz_22"
-        Me.lblAz_22.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_22.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_22.TabIndex = 484
         Me.lblAz_22.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -915,7 +915,7 @@ Partial Class frmGPS_Main
         Me.lblAz_21.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_21.Location = New System.Drawing.Point(508, 146)
         Me.lblAz_21.Name = "lblAz_21"
-        Me.lblAz_21.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_21.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_21.TabIndex = 481
         Me.lblAz_21.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -926,7 +926,7 @@ Partial Class frmGPS_Main
         Me.lblEl_24.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_24.Location = New System.Drawing.Point(577, 160)
         Me.lblEl_24.Name = "lblEl_24"
-        Me.lblEl_24.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_24.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_24.TabIndex = 491
         Me.lblEl_24.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -937,7 +937,7 @@ Partial Class frmGPS_Main
         Me.lblEl_23.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_23.Location = New System.Drawing.Point(554, 160)
         Me.lblEl_23.Name = "lblEl_23"
-        Me.lblEl_23.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_23.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_23.TabIndex = 488
         Me.lblEl_23.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -948,7 +948,7 @@ Partial Class frmGPS_Main
         Me.lblEl_22.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_22.Location = New System.Drawing.Point(531, 160)
         Me.lblEl_22.Name = "lblEl_22"
-        Me.lblEl_22.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_22.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_22.TabIndex = 485
         Me.lblEl_22.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -959,7 +959,7 @@ Partial Class frmGPS_Main
         Me.lblEl_21.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_21.Location = New System.Drawing.Point(508, 160)
         Me.lblEl_21.Name = "lblEl_21"
-        Me.lblEl_21.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_21.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_21.TabIndex = 482
         Me.lblEl_21.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -970,7 +970,7 @@ Partial Class frmGPS_Main
         Me.lblAz_20.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_20.Location = New System.Drawing.Point(485, 146)
         Me.lblAz_20.Name = "lblAz_20"
-        Me.lblAz_20.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_20.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_20.TabIndex = 474
         Me.lblAz_20.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -981,7 +981,7 @@ Partial Class frmGPS_Main
         Me.lblAz_19.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_19.Location = New System.Drawing.Point(462, 146)
         Me.lblAz_19.Name = "lblAz_19"
-        Me.lblAz_19.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_19.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_19.TabIndex = 470
         Me.lblAz_19.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -992,7 +992,7 @@ Partial Class frmGPS_Main
         Me.lblAz_18.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_18.Location = New System.Drawing.Point(439, 146)
         Me.lblAz_18.Name = "lblAz_18"
-        Me.lblAz_18.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_18.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_18.TabIndex = 466
         Me.lblAz_18.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1003,7 +1003,7 @@ Partial Class frmGPS_Main
         Me.lblAz_17.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_17.Location = New System.Drawing.Point(416, 146)
         Me.lblAz_17.Name = "lblAz_17"
-        Me.lblAz_17.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_17.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_17.TabIndex = 462
         Me.lblAz_17.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1014,7 +1014,7 @@ Partial Class frmGPS_Main
         Me.lblAz_16.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_16.Location = New System.Drawing.Point(393, 146)
         Me.lblAz_16.Name = "lblAz_16"
-        Me.lblAz_16.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_16.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_16.TabIndex = 458
         Me.lblAz_16.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1025,7 +1025,7 @@ Partial Class frmGPS_Main
         Me.lblAz_15.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_15.Location = New System.Drawing.Point(370, 146)
         Me.lblAz_15.Name = "lblAz_15"
-        Me.lblAz_15.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_15.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_15.TabIndex = 454
         Me.lblAz_15.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1036,7 +1036,7 @@ Partial Class frmGPS_Main
         Me.lblAz_14.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_14.Location = New System.Drawing.Point(347, 146)
         Me.lblAz_14.Name = "lblAz_14"
-        Me.lblAz_14.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_14.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_14.TabIndex = 450
         Me.lblAz_14.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1047,7 +1047,7 @@ Partial Class frmGPS_Main
         Me.lblAz_13.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_13.Location = New System.Drawing.Point(324, 146)
         Me.lblAz_13.Name = "lblAz_13"
-        Me.lblAz_13.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_13.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_13.TabIndex = 446
         Me.lblAz_13.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1058,7 +1058,7 @@ Partial Class frmGPS_Main
         Me.lblAz_12.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_12.Location = New System.Drawing.Point(301, 146)
         Me.lblAz_12.Name = "lblAz_12"
-        Me.lblAz_12.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_12.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_12.TabIndex = 431
         Me.lblAz_12.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1069,7 +1069,7 @@ Partial Class frmGPS_Main
         Me.lblAz_11.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_11.Location = New System.Drawing.Point(278, 146)
         Me.lblAz_11.Name = "lblAz_11"
-        Me.lblAz_11.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_11.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_11.TabIndex = 430
         Me.lblAz_11.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1080,7 +1080,7 @@ Partial Class frmGPS_Main
         Me.lblAz_10.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_10.Location = New System.Drawing.Point(255, 146)
         Me.lblAz_10.Name = "lblAz_10"
-        Me.lblAz_10.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_10.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_10.TabIndex = 429
         Me.lblAz_10.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1091,7 +1091,7 @@ Partial Class frmGPS_Main
         Me.lblAz_9.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_9.Location = New System.Drawing.Point(232, 146)
         Me.lblAz_9.Name = "lblAz_9"
-        Me.lblAz_9.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_9.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_9.TabIndex = 428
         Me.lblAz_9.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1102,7 +1102,7 @@ Partial Class frmGPS_Main
         Me.lblAz_8.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_8.Location = New System.Drawing.Point(209, 146)
         Me.lblAz_8.Name = "lblAz_8"
-        Me.lblAz_8.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_8.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_8.TabIndex = 427
         Me.lblAz_8.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1113,7 +1113,7 @@ Partial Class frmGPS_Main
         Me.lblAz_7.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_7.Location = New System.Drawing.Point(186, 146)
         Me.lblAz_7.Name = "lblAz_7"
-        Me.lblAz_7.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_7.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_7.TabIndex = 426
         Me.lblAz_7.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1124,7 +1124,7 @@ Partial Class frmGPS_Main
         Me.lblAz_6.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_6.Location = New System.Drawing.Point(163, 146)
         Me.lblAz_6.Name = "lblAz_6"
-        Me.lblAz_6.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_6.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_6.TabIndex = 425
         Me.lblAz_6.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1135,7 +1135,7 @@ Partial Class frmGPS_Main
         Me.lblAz_5.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_5.Location = New System.Drawing.Point(140, 146)
         Me.lblAz_5.Name = "lblAz_5"
-        Me.lblAz_5.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_5.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_5.TabIndex = 424
         Me.lblAz_5.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1146,7 +1146,7 @@ Partial Class frmGPS_Main
         Me.lblAz_4.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_4.Location = New System.Drawing.Point(117, 146)
         Me.lblAz_4.Name = "lblAz_4"
-        Me.lblAz_4.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_4.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_4.TabIndex = 423
         Me.lblAz_4.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1157,7 +1157,7 @@ Partial Class frmGPS_Main
         Me.lblAz_3.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_3.Location = New System.Drawing.Point(94, 146)
         Me.lblAz_3.Name = "lblAz_3"
-        Me.lblAz_3.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_3.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_3.TabIndex = 422
         Me.lblAz_3.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1168,7 +1168,7 @@ Partial Class frmGPS_Main
         Me.lblAz_2.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAz_2.Location = New System.Drawing.Point(71, 146)
         Me.lblAz_2.Name = "lblAz_2"
-        Me.lblAz_2.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_2.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_2.TabIndex = 421
         Me.lblAz_2.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1180,7 +1180,7 @@ Partial Class frmGPS_Main
         Me.lblAz_1.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblAz_1.Location = New System.Drawing.Point(48, 146)
         Me.lblAz_1.Name = "lblAz_1"
-        Me.lblAz_1.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblAz_1.Size = New System.Drawing.Size(24, 15)
         Me.lblAz_1.TabIndex = 420
         Me.lblAz_1.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1191,7 +1191,7 @@ Partial Class frmGPS_Main
         Me.lblEl_20.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_20.Location = New System.Drawing.Point(485, 160)
         Me.lblEl_20.Name = "lblEl_20"
-        Me.lblEl_20.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_20.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_20.TabIndex = 475
         Me.lblEl_20.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1202,7 +1202,7 @@ Partial Class frmGPS_Main
         Me.lblEl_19.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_19.Location = New System.Drawing.Point(462, 160)
         Me.lblEl_19.Name = "lblEl_19"
-        Me.lblEl_19.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_19.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_19.TabIndex = 471
         Me.lblEl_19.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1213,7 +1213,7 @@ Partial Class frmGPS_Main
         Me.lblEl_18.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_18.Location = New System.Drawing.Point(439, 160)
         Me.lblEl_18.Name = "lblEl_18"
-        Me.lblEl_18.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_18.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_18.TabIndex = 467
         Me.lblEl_18.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1224,7 +1224,7 @@ Partial Class frmGPS_Main
         Me.lblEl_17.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_17.Location = New System.Drawing.Point(416, 160)
         Me.lblEl_17.Name = "lblEl_17"
-        Me.lblEl_17.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_17.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_17.TabIndex = 463
         Me.lblEl_17.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1235,7 +1235,7 @@ Partial Class frmGPS_Main
         Me.lblEl_16.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_16.Location = New System.Drawing.Point(393, 160)
         Me.lblEl_16.Name = "lblEl_16"
-        Me.lblEl_16.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_16.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_16.TabIndex = 459
         Me.lblEl_16.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1246,7 +1246,7 @@ Partial Class frmGPS_Main
         Me.lblEl_15.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_15.Location = New System.Drawing.Point(370, 160)
         Me.lblEl_15.Name = "lblEl_15"
-        Me.lblEl_15.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_15.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_15.TabIndex = 455
         Me.lblEl_15.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1257,7 +1257,7 @@ Partial Class frmGPS_Main
         Me.lblEl_14.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_14.Location = New System.Drawing.Point(347, 160)
         Me.lblEl_14.Name = "lblEl_14"
-        Me.lblEl_14.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_14.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_14.TabIndex = 451
         Me.lblEl_14.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1268,7 +1268,7 @@ Partial Class frmGPS_Main
         Me.lblEl_13.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_13.Location = New System.Drawing.Point(324, 160)
         Me.lblEl_13.Name = "lblEl_13"
-        Me.lblEl_13.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_13.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_13.TabIndex = 447
         Me.lblEl_13.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1279,7 +1279,7 @@ Partial Class frmGPS_Main
         Me.lblEl_12.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_12.Location = New System.Drawing.Point(301, 160)
         Me.lblEl_12.Name = "lblEl_12"
-        Me.lblEl_12.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_12.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_12.TabIndex = 443
         Me.lblEl_12.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1290,7 +1290,7 @@ Partial Class frmGPS_Main
         Me.lblEl_11.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_11.Location = New System.Drawing.Point(278, 160)
         Me.lblEl_11.Name = "lblEl_11"
-        Me.lblEl_11.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_11.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_11.TabIndex = 442
         Me.lblEl_11.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1301,7 +1301,7 @@ Partial Class frmGPS_Main
         Me.lblEl_10.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_10.Location = New System.Drawing.Point(255, 160)
         Me.lblEl_10.Name = "lblEl_10"
-        Me.lblEl_10.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_10.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_10.TabIndex = 441
         Me.lblEl_10.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1312,7 +1312,7 @@ Partial Class frmGPS_Main
         Me.lblEl_9.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_9.Location = New System.Drawing.Point(232, 160)
         Me.lblEl_9.Name = "lblEl_9"
-        Me.lblEl_9.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_9.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_9.TabIndex = 440
         Me.lblEl_9.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1323,7 +1323,7 @@ Partial Class frmGPS_Main
         Me.lblEl_8.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_8.Location = New System.Drawing.Point(209, 160)
         Me.lblEl_8.Name = "lblEl_8"
-        Me.lblEl_8.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_8.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_8.TabIndex = 439
         Me.lblEl_8.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1334,7 +1334,7 @@ Partial Class frmGPS_Main
         Me.lblEl_7.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_7.Location = New System.Drawing.Point(186, 160)
         Me.lblEl_7.Name = "lblEl_7"
-        Me.lblEl_7.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_7.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_7.TabIndex = 438
         Me.lblEl_7.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1345,7 +1345,7 @@ Partial Class frmGPS_Main
         Me.lblEl_6.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_6.Location = New System.Drawing.Point(163, 160)
         Me.lblEl_6.Name = "lblEl_6"
-        Me.lblEl_6.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_6.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_6.TabIndex = 437
         Me.lblEl_6.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1356,7 +1356,7 @@ Partial Class frmGPS_Main
         Me.lblEl_5.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_5.Location = New System.Drawing.Point(140, 160)
         Me.lblEl_5.Name = "lblEl_5"
-        Me.lblEl_5.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_5.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_5.TabIndex = 436
         Me.lblEl_5.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1367,7 +1367,7 @@ Partial Class frmGPS_Main
         Me.lblEl_4.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_4.Location = New System.Drawing.Point(117, 160)
         Me.lblEl_4.Name = "lblEl_4"
-        Me.lblEl_4.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_4.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_4.TabIndex = 435
         Me.lblEl_4.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1378,7 +1378,7 @@ Partial Class frmGPS_Main
         Me.lblEl_3.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_3.Location = New System.Drawing.Point(94, 160)
         Me.lblEl_3.Name = "lblEl_3"
-        Me.lblEl_3.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_3.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_3.TabIndex = 434
         Me.lblEl_3.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1389,7 +1389,7 @@ Partial Class frmGPS_Main
         Me.lblEl_2.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_2.Location = New System.Drawing.Point(71, 160)
         Me.lblEl_2.Name = "lblEl_2"
-        Me.lblEl_2.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_2.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_2.TabIndex = 433
         Me.lblEl_2.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1400,7 +1400,7 @@ Partial Class frmGPS_Main
         Me.lblEl_1.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblEl_1.Location = New System.Drawing.Point(48, 160)
         Me.lblEl_1.Name = "lblEl_1"
-        Me.lblEl_1.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblEl_1.Size = New System.Drawing.Size(24, 15)
         Me.lblEl_1.TabIndex = 432
         Me.lblEl_1.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1411,7 +1411,7 @@ Partial Class frmGPS_Main
         Me.lblSV_12.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_12.Location = New System.Drawing.Point(301, 174)
         Me.lblSV_12.Name = "lblSV_12"
-        Me.lblSV_12.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_12.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_12.TabIndex = 419
         Me.lblSV_12.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1422,7 +1422,7 @@ Partial Class frmGPS_Main
         Me.lblSV_11.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_11.Location = New System.Drawing.Point(278, 174)
         Me.lblSV_11.Name = "lblSV_11"
-        Me.lblSV_11.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_11.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_11.TabIndex = 418
         Me.lblSV_11.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1433,7 +1433,7 @@ Partial Class frmGPS_Main
         Me.lblSV_10.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_10.Location = New System.Drawing.Point(255, 174)
         Me.lblSV_10.Name = "lblSV_10"
-        Me.lblSV_10.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_10.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_10.TabIndex = 417
         Me.lblSV_10.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1444,7 +1444,7 @@ Partial Class frmGPS_Main
         Me.lblSV_8.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_8.Location = New System.Drawing.Point(209, 174)
         Me.lblSV_8.Name = "lblSV_8"
-        Me.lblSV_8.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_8.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_8.TabIndex = 415
         Me.lblSV_8.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1455,7 +1455,7 @@ Partial Class frmGPS_Main
         Me.lblSV_7.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_7.Location = New System.Drawing.Point(186, 174)
         Me.lblSV_7.Name = "lblSV_7"
-        Me.lblSV_7.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_7.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_7.TabIndex = 414
         Me.lblSV_7.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1466,7 +1466,7 @@ Partial Class frmGPS_Main
         Me.lblSV_6.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_6.Location = New System.Drawing.Point(163, 174)
         Me.lblSV_6.Name = "lblSV_6"
-        Me.lblSV_6.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_6.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_6.TabIndex = 413
         Me.lblSV_6.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1477,7 +1477,7 @@ Partial Class frmGPS_Main
         Me.lblSV_5.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_5.Location = New System.Drawing.Point(140, 174)
         Me.lblSV_5.Name = "lblSV_5"
-        Me.lblSV_5.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_5.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_5.TabIndex = 412
         Me.lblSV_5.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1488,7 +1488,7 @@ Partial Class frmGPS_Main
         Me.lblSV_4.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_4.Location = New System.Drawing.Point(117, 174)
         Me.lblSV_4.Name = "lblSV_4"
-        Me.lblSV_4.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_4.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_4.TabIndex = 411
         Me.lblSV_4.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1499,7 +1499,7 @@ Partial Class frmGPS_Main
         Me.lblSV_3.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_3.Location = New System.Drawing.Point(94, 174)
         Me.lblSV_3.Name = "lblSV_3"
-        Me.lblSV_3.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_3.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_3.TabIndex = 410
         Me.lblSV_3.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1510,7 +1510,7 @@ Partial Class frmGPS_Main
         Me.lblSV_2.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_2.Location = New System.Drawing.Point(71, 174)
         Me.lblSV_2.Name = "lblSV_2"
-        Me.lblSV_2.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_2.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_2.TabIndex = 409
         Me.lblSV_2.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1521,7 +1521,7 @@ Partial Class frmGPS_Main
         Me.lblSV_1.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_1.Location = New System.Drawing.Point(48, 174)
         Me.lblSV_1.Name = "lblSV_1"
-        Me.lblSV_1.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_1.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_1.TabIndex = 408
         Me.lblSV_1.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1532,7 +1532,7 @@ Partial Class frmGPS_Main
         Me.lblSV_9.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_9.Location = New System.Drawing.Point(232, 174)
         Me.lblSV_9.Name = "lblSV_9"
-        Me.lblSV_9.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_9.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_9.TabIndex = 416
         Me.lblSV_9.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1543,7 +1543,7 @@ Partial Class frmGPS_Main
         Me.lblSV_24.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_24.Location = New System.Drawing.Point(577, 174)
         Me.lblSV_24.Name = "lblSV_24"
-        Me.lblSV_24.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_24.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_24.TabIndex = 479
         Me.lblSV_24.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1554,7 +1554,7 @@ Partial Class frmGPS_Main
         Me.lblSV_23.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_23.Location = New System.Drawing.Point(554, 174)
         Me.lblSV_23.Name = "lblSV_23"
-        Me.lblSV_23.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_23.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_23.TabIndex = 478
         Me.lblSV_23.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1565,7 +1565,7 @@ Partial Class frmGPS_Main
         Me.lblSV_22.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_22.Location = New System.Drawing.Point(531, 174)
         Me.lblSV_22.Name = "lblSV_22"
-        Me.lblSV_22.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_22.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_22.TabIndex = 477
         Me.lblSV_22.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1576,7 +1576,7 @@ Partial Class frmGPS_Main
         Me.lblSV_21.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_21.Location = New System.Drawing.Point(508, 174)
         Me.lblSV_21.Name = "lblSV_21"
-        Me.lblSV_21.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_21.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_21.TabIndex = 476
         Me.lblSV_21.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1587,7 +1587,7 @@ Partial Class frmGPS_Main
         Me.lblSV_20.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_20.Location = New System.Drawing.Point(485, 174)
         Me.lblSV_20.Name = "lblSV_20"
-        Me.lblSV_20.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_20.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_20.TabIndex = 473
         Me.lblSV_20.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1598,7 +1598,7 @@ Partial Class frmGPS_Main
         Me.lblSV_19.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_19.Location = New System.Drawing.Point(462, 174)
         Me.lblSV_19.Name = "lblSV_19"
-        Me.lblSV_19.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_19.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_19.TabIndex = 469
         Me.lblSV_19.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1609,7 +1609,7 @@ Partial Class frmGPS_Main
         Me.lblSV_18.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_18.Location = New System.Drawing.Point(439, 174)
         Me.lblSV_18.Name = "lblSV_18"
-        Me.lblSV_18.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_18.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_18.TabIndex = 465
         Me.lblSV_18.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1620,7 +1620,7 @@ Partial Class frmGPS_Main
         Me.lblSV_17.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_17.Location = New System.Drawing.Point(416, 174)
         Me.lblSV_17.Name = "lblSV_17"
-        Me.lblSV_17.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_17.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_17.TabIndex = 461
         Me.lblSV_17.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1631,7 +1631,7 @@ Partial Class frmGPS_Main
         Me.lblSV_16.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_16.Location = New System.Drawing.Point(393, 174)
         Me.lblSV_16.Name = "lblSV_16"
-        Me.lblSV_16.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_16.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_16.TabIndex = 457
         Me.lblSV_16.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1642,7 +1642,7 @@ Partial Class frmGPS_Main
         Me.lblSV_15.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_15.Location = New System.Drawing.Point(370, 174)
         Me.lblSV_15.Name = "lblSV_15"
-        Me.lblSV_15.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_15.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_15.TabIndex = 453
         Me.lblSV_15.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1653,7 +1653,7 @@ Partial Class frmGPS_Main
         Me.lblSV_14.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_14.Location = New System.Drawing.Point(347, 174)
         Me.lblSV_14.Name = "lblSV_14"
-        Me.lblSV_14.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_14.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_14.TabIndex = 449
         Me.lblSV_14.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1664,7 +1664,7 @@ Partial Class frmGPS_Main
         Me.lblSV_13.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV_13.Location = New System.Drawing.Point(324, 174)
         Me.lblSV_13.Name = "lblSV_13"
-        Me.lblSV_13.Size = New System.Drawing.Size(24, SNR_HeightVal)
+        Me.lblSV_13.Size = New System.Drawing.Size(24, 15)
         Me.lblSV_13.TabIndex = 445
         Me.lblSV_13.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
@@ -1918,7 +1918,7 @@ Partial Class frmGPS_Main
         Me.lblSV.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblSV.Location = New System.Drawing.Point(1, 174)
         Me.lblSV.Name = "lblSV"
-        Me.lblSV.Size = New System.Drawing.Size(46, SNR_HeightVal)
+        Me.lblSV.Size = New System.Drawing.Size(46, 15)
         Me.lblSV.TabIndex = 405
         Me.lblSV.Text = "SatID"
         Me.lblSV.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -2066,7 +2066,7 @@ Partial Class frmGPS_Main
         Me.lblLocTime.BackColor = System.Drawing.Color.Transparent
         Me.lblLocTime.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblLocTime.ForeColor = System.Drawing.Color.White
-        Me.lblLocTime.Location = New System.Drawing.Point(73, SNR_TopVal)
+        Me.lblLocTime.Location = New System.Drawing.Point(73, 132)
         Me.lblLocTime.Name = "lblLocTime"
         Me.lblLocTime.Size = New System.Drawing.Size(90, 18)
         Me.lblLocTime.TabIndex = 112
@@ -2365,7 +2365,7 @@ Partial Class frmGPS_Main
         Me.lblPPS_16.Location = New System.Drawing.Point(80, 0)
         Me.lblPPS_16.Name = "lblPPS_16"
         Me.lblPPS_16.Size = New System.Drawing.Size(19, 17)
-        Me.lblPPS_16.TabIndex = SNR_HeightVal
+        Me.lblPPS_16.TabIndex = 15
         Me.lblPPS_16.Text = "16"
         Me.lblPPS_16.Visible = False
         '
@@ -2693,7 +2693,7 @@ Partial Class frmGPS_Main
         Me.pbxGPS_Reading.Location = New System.Drawing.Point(738, 321)
         Me.pbxGPS_Reading.Name = "pbxGPS_Reading"
         Me.pbxGPS_Reading.Size = New System.Drawing.Size(136, 44)
-        Me.pbxGPS_Reading.TabIndex = SNR_TopVal
+        Me.pbxGPS_Reading.TabIndex = 132
         Me.pbxGPS_Reading.TabStop = False
         '
         'pbxModuleGuide
