@@ -18,7 +18,7 @@ Partial Public Class frmGPS_Main
         Dim SatCount As Integer
         Dim TempMID, TempCnt, TempNum, TempTot As String
         Dim TempSV As String = ""
-        Dim GSV_StringValue As String
+        Dim PrevMID As String
 
         TempMID = ""
         TempCnt = ""
@@ -27,7 +27,7 @@ Partial Public Class frmGPS_Main
 
         SatCount = 0
         LoopCount = 0
-        GSV_StringValue = ""
+        PrevMID = ""
         ' TotSat is rebuilt only from the totals of this call's sentences.
         TotSat = 0
 
@@ -50,17 +50,17 @@ Partial Public Class frmGPS_Main
         'Strip NMEA_GSV into individual NMEA sentances
         Dim GSV_Data As String = Me.NMEA_GSV
         While (GSV_Data <> "") 'Each pass through the loop represents 1 GSV message
-            Dim shift As Integer = 0
-            Dim delta As Integer = 0
-            shift = InStr(GSV_Data, "$", CompareMethod.Binary)
-            delta = InStr(GSV_Data, vbCrLf, CompareMethod.Binary)
-            ' The slice runs from the "$" for delta characters, so with "$" at position 1 it ends
+            Dim StartPos As Integer = 0
+            Dim EndPos As Integer = 0
+            StartPos = InStr(GSV_Data, "$", CompareMethod.Binary)
+            EndPos = InStr(GSV_Data, vbCrLf, CompareMethod.Binary)
+            ' The slice runs from the "$" for EndPos characters, so with "$" at position 1 it ends
             ' on the CR. NMEA_Msg is only replaced when a "$" comes before the CRLF.
-            If (shift > 0 And delta > shift) Then NMEA_Msg = Mid$(GSV_Data, shift, delta)
+            If (StartPos > 0 And EndPos > StartPos) Then NMEA_Msg = Mid$(GSV_Data, StartPos, EndPos)
             ' The remainder starts at the LF of the CRLF just found, so on later passes the "$" is
-            ' normally at position 2. Example: "$A,1" & vbCrLf & "$B" gives delta 5, NMEA_Msg
+            ' normally at position 2. Example: "$A,1" & vbCrLf & "$B" gives EndPos 5, NMEA_Msg
             ' "$A,1" & vbCr, and a remainder starting with vbLf.
-            If (delta > 0) Then GSV_Data = Mid$(GSV_Data, delta + 1) Else GSV_Data = ""
+            If (EndPos > 0) Then GSV_Data = Mid$(GSV_Data, EndPos + 1) Else GSV_Data = ""
 
             'Get individual values from string 1 value at a time (delimited by "," and terminated with "*cs" (checksum)
             If (GSV_Data <> "") Then
@@ -95,8 +95,8 @@ Partial Public Class frmGPS_Main
                 ' sentences with one ID adds its total once. Example: three sentences with ID A
                 ' and total 10, then two with ID B and total 7, give TotSat 17. An empty or
                 ' non-numeric total raises in CInt and is skipped, leaving TotSat unchanged.
-                If (TempMID <> GSV_StringValue) Then  'New GSV message
-                    GSV_StringValue = TempMID
+                If (TempMID <> PrevMID) Then  'New GSV message
+                    PrevMID = TempMID
                     TotSat = TotSat + CInt(TempTot)
                 End If
 
